@@ -1339,8 +1339,7 @@ Friend Class frmBalls
 
     ''' <summary>
     ''' Rebuilds BallSelect from the current Bag and Banko and updates the labels. Visibility is
-    ''' only switched off and color only set to black here. Any other label state is left as it was
-    ''' before the call.
+    ''' only switched off here; a label shown before the call stays shown.
     ''' </summary>
     Private Sub ShowBallSelection()
         ' Index 0 is set like the others. It never reaches the bag because Apply and Save count
@@ -1519,12 +1518,19 @@ Friend Class frmBalls
         End If
 
         ' After the clearing above, True marks a ball that is neither banko nor in the bag.
-        ' Inverting makes True mean "in the bag". Example: Banko = {7} and Bag = {3, 12} leave 3,
-        ' 7 and 12 True and all others False. Banko entries come out True as well, though their
-        ' labels stay hidden. With an empty bag, every shown ball ends False and gray.
+        ' Inverting makes True mean "in the bag". Example: Banko = {7} and Bag = {3, 12} leave 3
+        ' and 12 True and all others False: banko entries come out True as well, so they are set
+        ' back to False, and Apply and Save leave them out of the bag. With an empty bag, every
+        ' shown ball ends False and gray.
         For x = 0 To 49
             BallSelect(x) = Not (BallSelect(x))
         Next
+        For x = 1 To Banko(0)
+            BallSelect(Banko(x)) = False
+        Next x
+        For x = 0 To 49
+            Controls("Label" & x).ForeColor = System.Drawing.Color.Gray
+        Next x
         If BallSelect(0) = True Then Label0.ForeColor = System.Drawing.Color.Black
         If BallSelect(1) = True Then Label1.ForeColor = System.Drawing.Color.Black
         If BallSelect(2) = True Then Label2.ForeColor = System.Drawing.Color.Black

@@ -110,6 +110,17 @@ Public MustInherit Class ProgramTest
         FileClose(Number)
     End Sub
 
+    ''' <summary>
+    ''' Writes SKORLOTO.DAT as 2-byte records from record 1.
+    ''' </summary>
+    Protected Shared Sub WriteDat(ByVal Values As IEnumerable(Of Short))
+        FileOpen(1, "SKORLOTO.DAT", OpenMode.Random, , , 2)
+        For Each Value As Short In Values
+            FilePut(1, Value)
+        Next
+        FileClose(1)
+    End Sub
+
     Protected Shared Function ReadList(ByVal File As String) As List(Of Short())
         Dim Result As New List(Of Short())
         Dim Number As Integer = FreeFile()

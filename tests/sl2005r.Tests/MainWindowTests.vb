@@ -114,11 +114,7 @@ Public Class MainWindowTests
 
     <Fact> Public Sub F6AndF8LoadTheBagAndTheBankoFromTheDatFile()
         ' Records 1.. the bag (count, balls, zeros to record 50), records 51.. the banko.
-        FileOpen(1, "SKORLOTO.DAT", OpenMode.Random, , , 2)
-        For Each Value As Short In New Short() {7, 3, 8, 14, 22, 31, 40, 47}.Concat(Enumerable.Repeat(0S, 42)).Concat({2S, 14S, 40S})
-            FilePut(1, Value)
-        Next
-        FileClose(1)
+        WriteDat(New Short() {7, 3, 8, 14, 22, 31, 40, 47}.Concat(Enumerable.Repeat(0S, 42)).Concat({2S, 14S, 40S}))
         Dim Main As frmLoto = StartProgram()
         Answer(Sub() Press(Main, Keys.F6), "Yes")
         Assert.Equal(New Short() {7, 3, 8, 14, 22, 31, 40, 47}, Bag.Take(8))
