@@ -32,7 +32,7 @@
 		'
 		'Command3
 		'
-		Me.Command3.Location = New System.Drawing.Point(228, 285)
+		Me.Command3.Location = New System.Drawing.Point(308, 285)
 		Me.Command3.Name = "Command3"
 		Me.Command3.Size = New System.Drawing.Size(65, 23)
 		Me.Command3.TabIndex = 3
@@ -60,14 +60,14 @@
 		Me.List1.Font = New System.Drawing.Font("Courier New", 9.0!)
 		Me.List1.Location = New System.Drawing.Point(8, 8)
 		Me.List1.Name = "List1"
-		Me.List1.Size = New System.Drawing.Size(285, 270)
+		Me.List1.Size = New System.Drawing.Size(365, 270)
 		Me.List1.TabIndex = 0
 		'
 		'frmComLst
 		'
 		Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
 		Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-		Me.ClientSize = New System.Drawing.Size(301, 316)
+		Me.ClientSize = New System.Drawing.Size(381, 316)
 		Me.Controls.Add(Me.Command3)
 		Me.Controls.Add(Me.Command2)
 		Me.Controls.Add(Me.Command1)

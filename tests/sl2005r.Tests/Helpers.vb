@@ -41,21 +41,19 @@ Public MustInherit Class ProgramTest
         Dim Clock As New Timer With {.Interval = 30}
         AddHandler Clock.Tick,
             Sub()
-                For Each Open As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If Open.Visible AndAlso Open.Modal AndAlso Not Handled.Contains(Open) AndAlso Pending.Count > 0 Then
-                        Handled.Add(Open)
-                        Clock.Stop()
-                        Dim Reply As Object = Pending.Dequeue()
-                        If TypeOf Reply Is String Then
-                            Seen.Add(Open.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Open))
-                            Open.Controls.OfType(Of Button)().First(Function(B) B.Text.Replace("&", "") = Reply).PerformClick()
-                        Else
-                            CType(Reply, Action(Of Form))(Open)
-                        End If
-                        Clock.Start()
-                        Exit For
+                Dim Open As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(Window) Window.Visible AndAlso Window.Modal)
+                If Open IsNot Nothing AndAlso Not Handled.Contains(Open) AndAlso Pending.Count > 0 Then
+                    Handled.Add(Open)
+                    Clock.Stop()
+                    Dim Reply As Object = Pending.Dequeue()
+                    If TypeOf Reply Is String Then
+                        Seen.Add(Open.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Open))
+                        Open.Controls.OfType(Of Button)().First(Function(B) B.Text.Replace("&", "") = Reply).PerformClick()
+                    Else
+                        CType(Reply, Action(Of Form))(Open)
                     End If
-                Next
+                    Clock.Start()
+                End If
             End Sub
         Clock.Start()
         Try
