@@ -30,6 +30,7 @@
 		'
 		'Command3
 		'
+		Me.Command3.BackColor = System.Drawing.SystemColors.Control
 		Me.Command3.Location = New System.Drawing.Point(78, 152)
 		Me.Command3.Name = "Command3"
 		Me.Command3.Size = New System.Drawing.Size(60, 25)
@@ -39,6 +40,7 @@
 		'
 		'Command2
 		'
+		Me.Command2.BackColor = System.Drawing.SystemColors.Control
 		Me.Command2.Location = New System.Drawing.Point(218, 152)
 		Me.Command2.Name = "Command2"
 		Me.Command2.Size = New System.Drawing.Size(60, 25)
@@ -48,6 +50,7 @@
 		'
 		'Command1
 		'
+		Me.Command1.BackColor = System.Drawing.SystemColors.Control
 		Me.Command1.Location = New System.Drawing.Point(8, 152)
 		Me.Command1.Name = "Command1"
 		Me.Command1.Size = New System.Drawing.Size(60, 25)

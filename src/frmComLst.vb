@@ -34,15 +34,11 @@ Friend Class frmComLst
 		FileClose(Dosya)
 	End Sub
 
-	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click 'Print
-		KLTDY = False
-		Using Dialog As Form = NewPrintDialog()
-			Dialog.ShowDialog(Me)
-		End Using
-	End Sub
-
-	Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click 'Write
-		KLTDY = True
+	''' <summary>
+	''' Print sets KLTDY = False and Write sets KLTDY = True; either opens the list's dialog.
+	''' </summary>
+	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click, Command2.Click 'Print, Write
+		KLTDY = eventSender Is Command2
 		Using Dialog As Form = NewPrintDialog()
 			Dialog.ShowDialog(Me)
 		End Using
