@@ -1528,6 +1528,7 @@ Friend Class frmBalls
         For x = 1 To Banko(0)
             BallSelect(Banko(x)) = False
         Next x
+        ' Every label turns gray first, so only the balls in the bag end black.
         For x = 0 To 49
             Controls("Label" & x).ForeColor = System.Drawing.Color.Gray
         Next x
