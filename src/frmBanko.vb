@@ -9,7 +9,6 @@ Friend Class frmBanko
 	''' Indexed by ball number; True means chosen as banko. Index 0 is not used.
 	''' </summary>
 	Dim BankoSelect(49) As Boolean
-	Dim Balls(49) As Label
 
 	''' <summary>
 	''' Makes the 49 ball labels, ten to a row, and shows the current banko balls as chosen.
@@ -19,16 +18,16 @@ Friend Class frmBanko
 			BankoSelect(Banko(x)) = True
 		Next x
 		For x = 1 To 49
-			Balls(x) = New Label
-			Balls(x).Font = New Font("Microsoft Sans Serif", 8.25!, FontStyle.Bold)
-			Balls(x).Location = New Point(5 + ((x - 1) Mod 10) * 28, 8 + ((x - 1) \ 10) * 28)
-			Balls(x).Size = New Size(27, 27)
-			Balls(x).Tag = x
-			Balls(x).Text = CStr(x)
-			Balls(x).TextAlign = ContentAlignment.MiddleCenter
-			Balls(x).ForeColor = If(BankoSelect(x), Color.Black, Color.Gray)
-			AddHandler Balls(x).Click, AddressOf Ball_Click
-			Me.Controls.Add(Balls(x))
+			Dim Ball As New Label
+			Ball.Font = New Font("Microsoft Sans Serif", 8.25!, FontStyle.Bold)
+			Ball.Location = New Point(5 + ((x - 1) Mod 10) * 28, 8 + ((x - 1) \ 10) * 28)
+			Ball.Size = New Size(27, 27)
+			Ball.Tag = x
+			Ball.Text = CStr(x)
+			Ball.TextAlign = ContentAlignment.MiddleCenter
+			Ball.ForeColor = If(BankoSelect(x), Color.Black, Color.Gray)
+			AddHandler Ball.Click, AddressOf Ball_Click
+			Me.Controls.Add(Ball)
 		Next x
 	End Sub
 
