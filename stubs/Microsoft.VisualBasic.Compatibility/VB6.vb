@@ -6,12 +6,21 @@ Namespace VB6
     <HideModuleName()> Public Module Support
 
         ''' <summary>
+        ''' The screen's resolution, read once: the banner's timer converts on every tick.
+        ''' </summary>
+        Private ReadOnly ScreenDpi As PointF = ReadScreenDpi()
+
+        Private Function ReadScreenDpi() As PointF
+            Using g As Graphics = Graphics.FromHwnd(IntPtr.Zero)
+                Return New PointF(g.DpiX, g.DpiY)
+            End Using
+        End Function
+
+        ''' <summary>
         ''' Twips per pixel at the screen's resolution: 1440 twips make an inch.
         ''' </summary>
         Private Function TwipsPerPixel(ByVal Horizontal As Boolean) As Double
-            Using g As Graphics = Graphics.FromHwnd(IntPtr.Zero)
-                Return 1440.0 / If(Horizontal, g.DpiX, g.DpiY)
-            End Using
+            Return 1440.0 / If(Horizontal, ScreenDpi.X, ScreenDpi.Y)
         End Function
 
         Public Function PixelsToTwipsX(ByVal X As Double) As Double
