@@ -78,9 +78,10 @@ Friend Class frmBalls
 					FileOpen((DosyaNo), "SKORLOTO.DAT", OpenMode.Random, , , 2)
 					' x is a Short, so this reads the 2-byte count from record 1.
 					FileGet((DosyaNo), x, 1)
-					' Rejects files shorter than 2 bytes per announced ball. For example, a count
-					' of 10 needs at least 20 bytes to pass. The file is closed before leaving.
-					If y < 2 * x Then
+					' Rejects files shorter than the count record and 2 bytes per announced ball.
+					' For example, a count of 10 needs at least 22 bytes to pass. The file is
+					' closed before leaving.
+					If y < 2 * (x + 1) Then
 						Beep()
 						MsgBox("Invalid 'SKORLOTO.DAT' file format !", MsgBoxStyle.Exclamation, "! ERROR !")
                         FileClose((DosyaNo)) 'dosya kapat

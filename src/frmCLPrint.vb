@@ -46,6 +46,9 @@ Friend Class frmCLPrint
                     Else
                         DosyaNo = FreeFile()
                         FileOpen(DosyaNo, "SKORLOTO.LST", OpenMode.Random, , , Len(Kolon))
+                        ' A failed write shows its cause, closes the files it left open and goes
+                        ' on with the FileClose below.
+                        On Error GoTo WriteError
                         WriteCombinationList()
                         FileClose(DosyaNo)
                         Me.Text = " Combination List"
@@ -104,6 +107,11 @@ Friend Class frmCLPrint
 Man_no_print_device: 
 		Beep()
 		MsgBox("Printer is not ready !", , "! ERROR !")
+		Resume Next
+WriteError:
+		FileClose()
+		Beep()
+		MsgBox(Err.Description, MsgBoxStyle.Exclamation, "! ERROR !")
 		Resume Next
 	End Sub
 	
@@ -327,6 +335,7 @@ Man_no_print_device:
                 linePositionY = MargY + count * printFont.GetHeight(e.Graphics)
                 e.Graphics.DrawString(printString, printFont, System.Drawing.Brushes.Black, MargX, linePositionY, New StringFormat)
                 e.HasMorePages = False
+                printFont.Dispose()
                 Return
             End If
 
@@ -338,6 +347,7 @@ Man_no_print_device:
             e.HasMorePages = True
             sayfa = sayfa + 1
         End If
+        printFont.Dispose()
 
     End Sub
 

@@ -172,13 +172,16 @@ Friend Class frmLoto
             If KayitNo > 0 Then
                 Beep()
                 If MsgBox("Do you want to rename SKORLOTO.RND file as SKORLOTO.LST ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, " SKORLOTO 2005 Randomizer") = MsgBoxResult.Yes Then
-                    ' An existing SKORLOTO.LST is copied to SKORLOTO.OLD before it is overwritten.
+                    ' An existing SKORLOTO.LST is copied to SKORLOTO.OLD before it is overwritten, and
+                    ' stays as it is when that copy fails.
                     If Dir("SKORLOTO.LST") = "SKORLOTO.LST" Then FileCopy("SKORLOTO.LST", "SKORLOTO.OLD")
-                    FileCopy("SKORLOTO.RND", "SKORLOTO.LST")
+                    If Err.Number = 0 Then FileCopy("SKORLOTO.RND", "SKORLOTO.LST")
                 Else
                     Exit Sub
                 End If
-                ' The random file is deleted only after Yes; No leaves it in place.
+                ' The random file is deleted only after Yes and a copy that worked; No or a failed
+                ' copy leaves it in place.
+                If Err.Number <> 0 Then Beep() : MsgBox(Err.Description, MsgBoxStyle.Exclamation, "! ERROR !") : Exit Sub
                 Kill("SKORLOTO.RND")
                 Me.Text = " SKORLOTO 2005 Randomizer"
                 Beep()
@@ -207,6 +210,7 @@ Friend Class frmLoto
             If MsgBox("Do you want to delete 'SKORLOTO.RND' file ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, " SKORLOTO 2005 Randomizer") = MsgBoxResult.Yes Then
                 Kill("SKORLOTO.RND")
                 Beep()
+                If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Exclamation, "! ERROR !") : Exit Sub
                 MsgBox("SKORLOTO.RND file has been deleted.")
                 Me.Text = " SKORLOTO 2005 Randomizer"
             End If

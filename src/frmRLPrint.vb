@@ -40,6 +40,8 @@ Friend Class frmRLPrint
 			FileOpen(DosyaNo, "SKORLOTO.RND", OpenMode.Random, , , Len(Kolon))
 		End If
 		If KLTDY = True Then
+			' A failed write shows its cause, closes the files it left open and goes on after the call.
+			On Error GoTo WriteError
 			WriteRandomCList()
 		Else
 			' A printer failure shows a message, then Resume Next continues with the statement
@@ -73,6 +75,11 @@ Fin:
 PrinterError:
 		Beep()
 		MsgBox("Printer is not ready !", MsgBoxStyle.OkOnly, "! ERROR !")
+		Resume Next
+WriteError:
+		FileClose()
+		Beep()
+		MsgBox(Err.Description, MsgBoxStyle.Exclamation, "! ERROR !")
 		Resume Next
 	End Sub
 	
@@ -232,12 +239,14 @@ PrinterError:
                 yPos = topMargin + (count * pFont.GetHeight(e.Graphics))
                 e.Graphics.DrawString(strPrint, pFont, System.Drawing.Brushes.Black, leftMargin, yPos, New System.Drawing.StringFormat)
 				e.HasMorePages = False
+				pFont.Dispose()
 				Return
 			End If
 		End While
 		e.HasMorePages = True
 		' RndKayitNo already points at the next record, so the next page continues from there.
 		sayfa = sayfa + 1
+		pFont.Dispose()
 	End Sub
 	
 	''' <summary>

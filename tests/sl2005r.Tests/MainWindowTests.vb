@@ -101,6 +101,13 @@ Public Class MainWindowTests
         Assert.False(File.Exists("SKORLOTO.RND"))
         Assert.Equal(2, ReadList("SKORLOTO.LST").Count)
         Assert.Equal(New Short() {1, 2, 3, 4, 5, 6}, ReadList("SKORLOTO.OLD").Single())
+        ' A copy that fails, here onto a locked list, reports it and keeps the .RND file.
+        WriteList("SKORLOTO.RND", {19, 20, 21, 22, 23, 24})
+        Using Lock As New FileStream("SKORLOTO.LST", FileMode.Open, FileAccess.Read, FileShare.None)
+            Assert.DoesNotContain("saved", Answer(Sub() Press(Main, Keys.F3), "Yes", "OK")(1))
+        End Using
+        Assert.Equal(New Short() {19, 20, 21, 22, 23, 24}, ReadList("SKORLOTO.RND").Single())
+        Assert.Equal(2, ReadList("SKORLOTO.LST").Count)
     End Sub
 
     <Fact> Public Sub F4DeletesTheRndFileAfterYes()
