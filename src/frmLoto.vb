@@ -12,7 +12,7 @@ Friend Class frmLoto
     ''' Dakika is the minute of the last draw or Picture0 click. A counts ticks for the draw
     ''' animation.
     ''' </summary>
-    Dim A, B, C, Dakika As Short
+    Dim A, Dakika As Short
     ''' <summary>
     ''' This is the banner direction; True moves it right.
     ''' </summary>
@@ -26,7 +26,7 @@ Friend Class frmLoto
     Private Sub Check1_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check1.CheckStateChanged
         ' Turning sort on sorts and redisplays the current numbers. Turning it off leaves them in
         ' sorted order.
-        If Check1.CheckState = 0 Then
+        If Check1.CheckState = CheckState.Unchecked Then
         Else
             AscendingSort()
             ChangeCurrentBalls()
@@ -94,7 +94,7 @@ Friend Class frmLoto
 
     Private Sub frmLoto_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
         ' The generator is reseeded from the timer on every activation of the window.
-        Randomize(CDbl(Microsoft.VisualBasic.Timer))
+        Randomize(Microsoft.VisualBasic.Timer)
     End Sub
 
     ''' <summary>
@@ -155,7 +155,7 @@ Friend Class frmLoto
             FileOpen(DosyaNo, "SL2005.CFG", OpenMode.Random, , , Len(Ust))
             ' The position is read only if the file holds more than one record. Otherwise Ust and
             ' Sol stay 0 and the window moves to the top-left corner.
-            If CDbl(FileLen("SL2005.CFG")) / CDbl(Len(Ust)) > 1 Then
+            If FileLen("SL2005.CFG") / Len(Ust) > 1 Then
                 FileGet(DosyaNo, Ust, 1)
                 FileGet(DosyaNo, Sol, 2)
             End If
@@ -168,7 +168,7 @@ Friend Class frmLoto
     Private Sub mnuChangeRndFile_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuChangeRndFile.Click
         If Dir("SKORLOTO.RND") = "SKORLOTO.RND" Then
             On Error Resume Next
-            Dim KayitNo = CInt(CDbl(FileLen("SKORLOTO.RND")) / CDbl(Len(Kolon)))
+            Dim KayitNo = CInt(FileLen("SKORLOTO.RND") / Len(Kolon))
             If KayitNo > 0 Then
                 Beep()
                 If MsgBox("Do you want to rename SKORLOTO.RND file as SKORLOTO.LST ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, " SKORLOTO 2005 Randomizer") = MsgBoxResult.Yes Then
@@ -255,7 +255,7 @@ Friend Class frmLoto
 
     Private Sub mnuSaveRndColumn_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuSaveRndColumn.Click
         Dim KayitNo As Integer
-        If Dir("SKORLOTO.RND") = "SKORLOTO.RND" Then KayitNo = CInt(CDbl(FileLen("SKORLOTO.RND")) / CDbl(Len(Kolon)))
+        If Dir("SKORLOTO.RND") = "SKORLOTO.RND" Then KayitNo = CInt(FileLen("SKORLOTO.RND") / Len(Kolon))
         x = 1
         Do While x <= 6
             ' A number below 1 means no draw has set Numara yet, and nothing is saved.
@@ -268,7 +268,7 @@ Friend Class frmLoto
         Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
         ' With Number Sort off, the numbers are sorted here before saving. This also reorders
         ' Numara without refreshing the labels.
-        If Check1.CheckState = 0 Then AscendingSort()
+        If Check1.CheckState = CheckState.Unchecked Then AscendingSort()
         DosyaNo = FreeFile()
         FileOpen(DosyaNo, "SKORLOTO.RND", OpenMode.Random, , , Len(Kolon))
         ' KayitNo is 0 when the file is missing, so the record goes to position 1. Otherwise it is
@@ -304,7 +304,7 @@ Friend Class frmLoto
         If Dir("SKORLOTO.LST") = "SKORLOTO.LST" Then
             ' Any nonzero length passes here, while the RND check asks for at least one full
             ' record.
-            If CDbl(FileLen("SKORLOTO.LST")) / CDbl(Len(Kolon)) > 0 Then
+            If FileLen("SKORLOTO.LST") / Len(Kolon) > 0 Then
                 frmComLst.Show()
             Else
                 Beep()
@@ -318,7 +318,7 @@ Friend Class frmLoto
 
     Private Sub mnuShowRndList_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuShowRndList.Click
         If Dir("SKORLOTO.RND") = "SKORLOTO.RND" Then
-            If CDbl(FileLen("SKORLOTO.RND")) / CDbl(Len(Kolon)) >= 1 Then
+            If FileLen("SKORLOTO.RND") / Len(Kolon) >= 1 Then
                 frmRndLst.Show()
                 Me.Text = " SKORLOTO 2005 Randomizer"
                 Exit Sub
@@ -495,7 +495,7 @@ Friend Class frmLoto
             Loop
             x = x + 1
         Loop
-        If Check1.CheckState = 1 Then AscendingSort()
+        If Check1.CheckState = CheckState.Checked Then AscendingSort()
     End Sub
 
     ''' <summary>
@@ -522,7 +522,7 @@ Friend Class frmLoto
     Private Sub GetBallsFromList()
         Dim KayitNo, Sayac As Integer
         If Dir("SKORLOTO.LST") = "SKORLOTO.LST" Then
-            KayitNo = CInt(CDbl(FileLen("SKORLOTO.LST")) / CDbl(Len(Kolon)))
+            KayitNo = CInt(FileLen("SKORLOTO.LST") / Len(Kolon))
             If KayitNo >= 1 Then
                 Randomize()
                 ' Rnd is in [0, 1), so Sayac runs from 1 to KayitNo, e.g. 1 to 10 for 10 records.
@@ -531,7 +531,7 @@ Friend Class frmLoto
                 FileOpen(DosyaNo, "SKORLOTO.LST", OpenMode.Random, , , Len(Kolon))
                 ' CInt can round the count past the last full record. In that case Numara keeps
                 ' its previous numbers, but the labels and the title are still updated.
-                If Sayac <= CDbl(FileLen("SKORLOTO.LST")) / CDbl(Len(Kolon)) Then
+                If Sayac <= FileLen("SKORLOTO.LST") / Len(Kolon) Then
                     FileGet(DosyaNo, Kolon, Sayac)
                     Numara(1) = Kolon.Sayi1
                     Numara(2) = Kolon.Sayi2
