@@ -121,7 +121,6 @@ WriteError:
 	
 	Private Sub frmCLPrint_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
-		Dim Shift As Short = eventArgs.KeyData \ &H10000
 
 		Select Case KeyCode
             Case System.Windows.Forms.Keys.Escape
@@ -166,7 +165,6 @@ WriteError:
 
     Private Sub WriteCombinationList()
 
-        Dim tmpKolon As LotoKolonu
         Dim OneChar As New VB6.FixedLengthString(1)
         Dim TxtNo As Short
         Dim ITER As Integer
@@ -212,8 +210,7 @@ WriteError:
                 Next Q
             End If
 
-            FileGet(DosyaNo, tmpKolon, KayitNo)
-            Kolon = tmpKolon
+            FileGet(DosyaNo, Kolon, KayitNo)
 
             CSUM = Kolon.Sayi1 + Kolon.Sayi2 + Kolon.Sayi3 + Kolon.Sayi4 + Kolon.Sayi5 + Kolon.Sayi6
             StrSayi(0) = CStr(CSUM)
@@ -290,7 +287,7 @@ WriteError:
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
 
 
-        Dim MargX, MargY, PageWidth, PageHeight, linesPerPage As Single
+        Dim MargX, MargY, linesPerPage As Single
         Dim printString As String = Nothing
         Dim linePositionY As Single = 0
 
@@ -307,11 +304,11 @@ WriteError:
             printString = "< SKORLOTO 2005.NET Randomizer >"
             linePositionY = MargY
             e.Graphics.DrawString(printString, printFont, System.Drawing.Brushes.Black, MargX, linePositionY, New StringFormat)
-            printString = "6/49 Combination List [ " & CType(Now(), Date).ToShortDateString & " ]" & "  Page 1"
+            printString = "6/49 Combination List [ " & Now.ToShortDateString & " ]" & "  Page 1"
             linePositionY = MargY + 2 * printFont.GetHeight(e.Graphics)
             count = 4
         Else
-            printString = "6/49 Combination List [ " & CType(Now(), Date).ToShortDateString & " ]" & "  Page " & sayfa
+            printString = "6/49 Combination List [ " & Now.ToShortDateString & " ]" & "  Page " & sayfa
             linePositionY = MargY
             count = 2
         End If
@@ -357,7 +354,6 @@ WriteError:
     ''' beforehand.
     ''' </summary>
     Private Function CombinationLineStr(ByVal C As Integer) As String
-        Dim tmpKolon As LotoKolonu
 
         StrKayitNo = CStr(C)
         Q = LenPSN - Len(StrKayitNo)
@@ -367,8 +363,7 @@ WriteError:
             Next Q
         End If
 
-        FileGet(DosyaNo, tmpKolon, C)
-        Kolon = tmpKolon
+        FileGet(DosyaNo, Kolon, C)
 
         CSUM = Kolon.Sayi1 + Kolon.Sayi2 + Kolon.Sayi3 + Kolon.Sayi4 + Kolon.Sayi5 + Kolon.Sayi6
         StrSayi(0) = CStr(CSUM)
