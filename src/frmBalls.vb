@@ -75,16 +75,16 @@ Friend Class frmBalls
 					DosyaNo = FreeFile() 'dosya numarasi belirle
 					' Record length 2 matches one Short per record, so record n starts at byte
 					' 2*(n-1).
-					FileOpen((DosyaNo), "SKORLOTO.DAT", OpenMode.Random, , , 2)
+					FileOpen(DosyaNo, "SKORLOTO.DAT", OpenMode.Random, , , 2)
 					' x is a Short, so this reads the 2-byte count from record 1.
-					FileGet((DosyaNo), x, 1)
+					FileGet(DosyaNo, x, 1)
 					' Rejects files shorter than the count record and 2 bytes per announced ball.
 					' For example, a count of 10 needs at least 22 bytes to pass. The file is
 					' closed before leaving.
 					If y < 2 * (x + 1) Then
 						Beep()
 						MsgBox("Invalid 'SKORLOTO.DAT' file format !", MsgBoxStyle.Exclamation, "! ERROR !")
-                        FileClose((DosyaNo)) 'dosya kapat
+                        FileClose(DosyaNo) 'dosya kapat
 						Exit Sub
 					End If
 					' A count of 0, a negative count, or one of 50 and above leaves an empty bag.
@@ -95,7 +95,7 @@ Friend Class frmBalls
 							' Bag(0) is read once as the loop limit. Lowering it inside the loop
 							' does not shorten the loop; the Exit For below does.
 							For x = 1 To Bag(0)
-								FileGet((DosyaNo), y, x + 1)
+								FileGet(DosyaNo, y, x + 1)
 								' The first value outside 1 to 49 ends the list. Bag keeps only
 								' the entries read before it, and later records are ignored.
 								If y < 1 Or y > 49 Then
@@ -129,7 +129,7 @@ Friend Class frmBalls
 								' When every loaded ball was banko, Bag(0) stays 0 and the window
 								' is not redrawn.
 								If y = 0 Then
-                                    FileClose((DosyaNo)) 'dosya kapat
+                                    FileClose(DosyaNo) 'dosya kapat
 									Exit Sub
 								End If 
                             End If
@@ -139,7 +139,7 @@ Friend Class frmBalls
                     Else
                         Bag(0) = 0
                     End If
-                    FileClose((DosyaNo)) 'dosya kapat
+                    FileClose(DosyaNo) 'dosya kapat
                     ' The display is rebuilt only after the file is closed.
                     ShowBallSelection()
                 End If
@@ -175,12 +175,12 @@ Friend Class frmBalls
                 End If 
             Next x
             DosyaNo = FreeFile() 'dosya numarasi belirle
-            FileOpen((DosyaNo), "SKORLOTO.DAT", OpenMode.Random, , , 2)
+            FileOpen(DosyaNo, "SKORLOTO.DAT", OpenMode.Random, , , 2)
             ' Record 1 gets the count Bag(0), and records 2 to Bag(0)+1 get the balls in ascending
             ' order.
             For x = 0 To Bag(0)
                 y = Bag(x)
-                FilePut((DosyaNo), y, (x + 1))
+                FilePut(DosyaNo, y, x + 1)
             Next x
             ' Pads with zeros up to record 50, so every saved file holds 50 records, 100 bytes.
             ' Example: 8 balls fill records 2 to 9, and records 10 to 50 hold 0. Load reads only
@@ -188,10 +188,10 @@ Friend Class frmBalls
             If Bag(0) < 49 Then
                 For x = (Bag(0) + 1) To 49
                     y = 0
-                    FilePut((DosyaNo), y, (x + 1))
+                    FilePut(DosyaNo, y, x + 1)
                 Next x
             End If 
-            FileClose((DosyaNo)) 'dosya kapat
+            FileClose(DosyaNo) 'dosya kapat
             Beep()
             MsgBox("Selected balls have been saved into SKORLOTO.DAT file", MsgBoxStyle.OkOnly, " SKORLOTO 2005 Randomizer")
         End If
@@ -205,9 +205,7 @@ Friend Class frmBalls
                                  ByVal eventArgs As System.Windows.Forms.KeyEventArgs) _
                                  Handles MyBase.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
-		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		' 27 is the Escape key code.
-		If KeyCode = 27 Then Me.Close()
+		If KeyCode = System.Windows.Forms.Keys.Escape Then Me.Close()
 		If KeyCode = System.Windows.Forms.Keys.F1 Then
 			Command1_Click(Command1, New System.EventArgs())
 		End If
