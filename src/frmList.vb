@@ -25,7 +25,6 @@ Friend Class frmList
 	
 	Private Sub frmList_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
-		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		If KeyCode = System.Windows.Forms.Keys.Escape Then
 			Me.Close()
 		ElseIf KeyCode = System.Windows.Forms.Keys.F1 Then 

@@ -20,7 +20,7 @@ Friend Class frmRLPrint
 		Else
 			If MsgBox("Do you want to print random combinations list ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "SKORLOTO 2005 Randomizer") = MsgBoxResult.No Then GoTo Fin
 		End If
-		' Record count is file length divided by the fixed record length, e.g. 1200 bytes at 12
+		' Record count is file length divided by the fixed record length, e.g. 1400 bytes at 14
 		' bytes per record gives 100 records.
 		RndSonKayit = FileLen("SKORLOTO.RND") / Len(Kolon)
 		If PrintStartNum < 1 Or PrintStartNum > RndSonKayit Then
@@ -89,12 +89,11 @@ WriteError:
 	
 	Private Sub frmRLPrint_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
-		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		If KeyCode = System.Windows.Forms.Keys.Escape Then
 			Me.Close()
 		ElseIf KeyCode = System.Windows.Forms.Keys.F1 Then 
 			Command1_Click(Command1, New System.EventArgs())
-		ElseIf KeyCode = 121 Then 
+		ElseIf KeyCode = System.Windows.Forms.Keys.F10 Then 
 			Beep()
 			MsgBox("F1= Print/Write" & Chr(13) & Chr(13) & "ESC= Close", MsgBoxStyle.OKOnly, " FUNCTION KEYS")
 		End If
